@@ -1,37 +1,37 @@
 Public Class UpdateCheckerTests
-    ' Points the UpdateUrl setting of this test run's config file at the given address.
-    Friend Shared Sub SetUpdateUrl(url As String)
-        Dim map As New ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
-        Dim config As Configuration = ConfigurationManager.OpenMappedExeConfiguration(map, ConfigurationUserLevel.None)
-        config.AppSettings.Settings.Remove("UpdateUrl")
-        config.AppSettings.Settings.Add("UpdateUrl", url)
-        config.Save()
-        ConfigurationManager.RefreshSection("appSettings")
-    End Sub
-
-    ' Points the UpdateUrl setting at a version file announcing the given version.
-    Private Shared Sub AnnounceVersion(version As String)
-        Dim file As String = Path.Combine(Path.GetTempPath(), "version.xml")
-        System.IO.File.WriteAllText(file, $"<VersionInfo><Version>{version}</Version><ReleaseNotes>Notas</ReleaseNotes><Mandatory>true</Mandatory><DownloadUrl>update.zip</DownloadUrl></VersionInfo>")
-        SetUpdateUrl(file)
-    End Sub
+    ' Serves a version file announcing the given version at the UpdateUrl of the tests' App.config
+    ' while the program checks for updates.
+    Private Shared Function CheckAgainst(version As String) As VersionInfo
+        Using listener As New Net.HttpListener()
+            listener.Prefixes.Add("http://localhost:8766/")
+            listener.Start()
+            Dim serving As Threading.Tasks.Task = Threading.Tasks.Task.Run(
+                Sub()
+                    Dim response As Net.HttpListenerResponse = listener.GetContext().Response
+                    Dim body As Byte() = Text.Encoding.UTF8.GetBytes($"<VersionInfo><Version>{version}</Version><ReleaseNotes>Notas</ReleaseNotes><Mandatory>true</Mandatory><DownloadUrl>update.zip</DownloadUrl></VersionInfo>")
+                    response.OutputStream.Write(body, 0, body.Length)
+                    response.Close()
+                End Sub)
+            Dim info As VersionInfo = UpdateChecker.CheckForUpdates()
+            serving.Wait()
+            Return info
+        End Using
+    End Function
 
     <Fact>
     Public Sub CheckForUpdatesOffersOnlyANewerVersion()
-        AnnounceVersion("1.1.0.0")
-        Dim info As VersionInfo = UpdateChecker.CheckForUpdates()
+        Dim info As VersionInfo = CheckAgainst("1.1.0.0")
         Assert.Equal("1.1.0.0", info.Version)
         Assert.Equal("Notas", info.ReleaseNotes)
         Assert.True(info.Mandatory)
         Assert.Equal("update.zip", info.DownloadUrl)
 
-        AnnounceVersion("1.0.0.0")
-        Assert.Null(UpdateChecker.CheckForUpdates())
+        Assert.Null(CheckAgainst("1.0.0.0"))
     End Sub
 
     <Fact>
     Public Sub CheckForUpdatesGivesNothingWhenNoServerAnswers()
-        SetUpdateUrl("http://localhost:1/version.xml")
+        ' Outside CheckAgainst nothing listens at the tests' UpdateUrl.
         Assert.Null(UpdateChecker.CheckForUpdates())
     End Sub
 
