@@ -14,7 +14,7 @@ Namespace My
         Protected Overrides Function OnInitialize(commandLineArgs As System.Collections.ObjectModel.ReadOnlyCollection(Of String)) As Boolean
             Dim result As Boolean = MyBase.OnInitialize(commandLineArgs)
 
-            ' Observação: Esta chamada bloqueou toque na Interface do Usuário, enquanto aplica novas versões.
+            ' Observação: esta chamada bloqueia a interface do usuário enquanto aplica novas versões.
             CheckForUpdatesSync()
 
             ' A No answer and a finished install both leave No here, so this path ends startup
@@ -32,10 +32,10 @@ Namespace My
                 splash.ShowInTaskbar = False
                 splash.WindowState = FormWindowState.Minimized
 
-                'Mostrar informações sobre a Check
+                'Mostrar informações sobre a verificação
                 splash.Show()
 
-                'Deixar o Windows processar as  Mensagem que set Windows.
+                'Deixar o Windows processar as mensagens pendentes.
                 My.Application.DoEvents()
 
                 'Verificar se tem atualizações
@@ -44,7 +44,7 @@ Namespace My
                 ' Nothing means no newer version, so no dialog is shown.
                 If info IsNot Nothing Then
 
-                    ' Perguntar ao usuário quando a atualização é para a thread principal
+                    ' Perguntar ao usuário, na thread principal, se deseja atualizar
                     _updateResult = CType(splash.Invoke(Function() MessageBox.Show(splash, $"Uma nova versão ({info.Version}) está disponível. Deseja atualizar agora?{Environment.NewLine}{Environment.NewLine}Notas da versão: {info.ReleaseNotes}", "Atualização Disponível", If(info.Mandatory, MessageBoxButtons.OK, MessageBoxButtons.YesNo), MessageBoxIcon.Information)), DialogResult)
 
                     ' A mandatory update shows only an OK button, which returns OK rather than
@@ -63,7 +63,7 @@ Namespace My
         End Sub
 
         Private Function UpdateIsMandatory() As Boolean
-            ' Se a atualização não é obrigatória. Então, retorne Falso, caso contrário, verifique sua lógica para determinar se é obrigatória. não deve bloquear a essa UI para sugerir uma atualização desta thread.
+            ' Retorne False se a atualização não for obrigatória; caso contrário, coloque aqui a lógica que decide se ela é. Não bloqueie a interface desta thread para sugerir uma atualização.
 
             Return False
         End Function
